@@ -22,6 +22,7 @@ Public Class ProductLog
         ' The .mdf file in the app data folder marks that the database was created, which keeps
         ' this to a single run.
         If Not System.IO.File.Exists(appData + "BMSLog.mdf") Then
+            System.IO.Directory.CreateDirectory(appData)
             Dim str As String
             str = "CREATE DATABASE BMSLOG ON PRIMARY " &
             "(NAME =BMSLog, " &
