@@ -83,11 +83,11 @@ Namespace Global.SqlClient
             Dim create As Match = Regex.Match(Inner.CommandText, "^\s*CREATE\s+DATABASE\s+(\w+).*FILENAME\s*=\s*'([^']*)'", RegexOptions.IgnoreCase Or RegexOptions.Singleline)
             If create.Success Then
                 Dim file As String = create.Groups(2).Value.Replace("\"c, Path.DirectorySeparatorChar)
+                SqliteConnection.CreateFile(file)
                 Dim record As New SqliteCommand("INSERT INTO databases(name, path) VALUES(@name, @path);", Connection.Inner)
                 record.Parameters.AddWithValue("@name", create.Groups(1).Value)
                 record.Parameters.AddWithValue("@path", file)
                 record.ExecuteNonQuery()
-                SqliteConnection.CreateFile(file)
                 Return -1
             End If
             Inner.Connection = Connection.Inner
