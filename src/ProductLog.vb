@@ -57,40 +57,42 @@ Public Class ProductLog
             ' the file is already there.
             conn.ConnectionString = "Server=.\SQLEXPRESS;Integrated security=SSPI;database=BMSLog"
             conn.Open()
-            Dim ans As String
-            Dim lastIdSql As String = "SELECT TOP 1 ReportID FROM myTable ORDER BY ReportID DESC;"
-            cmd = New SqlClient.SqlCommand(lastIdSql, conn)
-            ' ExecuteScalar gives Nothing on an empty table and Convert.ToInt32 turns that into 0,
-            ' so the first report gets ID 1. Otherwise it is the highest ID plus one, e.g. 41
-            ' becomes 42.
-            ans = CStr(Convert.ToInt32(cmd.ExecuteScalar())) 'Changed value to string so we can use it for the unique ID
-            If CType(ans, Double) <= 0 Then 'if there are no previous entries then we start with 1, if there are then we increase by 1 from the previous entry
-                reportID = "1"
-            Else
-                reportID = CStr(CType(ans, Double) + 1)
-            End If
-            Dim identity As Integer
-            Dim customerSql As String = "SELECT CustomerID FROM customer Where name = @name;"
-            cmd = New SqlClient.SqlCommand(customerSql, conn)
-            cmd.Parameters.AddWithValue("@name", fMainForm.ComboBox1.Text)
-            ' With no matching customer row this yields 0, and the report is saved with CustomerID
-            ' 0. Run addCustomer first for a new name so the lookup finds its ID.
-            identity = Convert.ToInt32(cmd.ExecuteScalar())
-            Dim dat As DateTime = DateTime.Now
-            sql = "INSERT INTO myTable(ReportID, Version, Serial, Model, Comment, Date, CustomerID) VALUES(" + reportID + ",@version,@Serial,@Model,@comment,@date,@CustomerID );"
-            cmd = New SqlClient.SqlCommand(sql, conn)
-            ' Every non-digit is removed before parsing, so "v1.2.3" is stored as 123. A version
-            ' with no digits at all makes Integer.Parse throw.
-            cmd.Parameters.AddWithValue("@version", Integer.Parse(System.Text.RegularExpressions.Regex.Replace(versionins, "[^\d]", "")))
-            cmd.Parameters.AddWithValue("@Serial", serialins)
-            cmd.Parameters.AddWithValue("@Model", modelins)
-            cmd.Parameters.AddWithValue("@comment", commentins)
-            cmd.Parameters.AddWithValue("@date", dat)
-            cmd.Parameters.AddWithValue("@CustomerID", identity)
-            cmd.ExecuteNonQuery()
-            If conn.State = ConnectionState.Open Then
-                conn.Close()
-            End If
+            Try
+                Dim ans As String
+                Dim lastIdSql As String = "SELECT TOP 1 ReportID FROM myTable ORDER BY ReportID DESC;"
+                cmd = New SqlClient.SqlCommand(lastIdSql, conn)
+                ' ExecuteScalar gives Nothing on an empty table and Convert.ToInt32 turns that into 0,
+                ' so the first report gets ID 1. Otherwise it is the highest ID plus one, e.g. 41
+                ' becomes 42.
+                ans = CStr(Convert.ToInt32(cmd.ExecuteScalar())) 'Changed value to string so we can use it for the unique ID
+                If CType(ans, Double) <= 0 Then 'if there are no previous entries then we start with 1, if there are then we increase by 1 from the previous entry
+                    reportID = "1"
+                Else
+                    reportID = CStr(CType(ans, Double) + 1)
+                End If
+                Dim identity As Integer
+                Dim customerSql As String = "SELECT CustomerID FROM customer Where name = @name;"
+                cmd = New SqlClient.SqlCommand(customerSql, conn)
+                cmd.Parameters.AddWithValue("@name", fMainForm.ComboBox1.Text)
+                ' With no matching customer row this yields 0, and the report is saved with CustomerID
+                ' 0. Run addCustomer first for a new name so the lookup finds its ID.
+                identity = Convert.ToInt32(cmd.ExecuteScalar())
+                Dim dat As DateTime = DateTime.Now
+                sql = "INSERT INTO myTable(ReportID, Version, Serial, Model, Comment, Date, CustomerID) VALUES(" + reportID + ",@version,@Serial,@Model,@comment,@date,@CustomerID );"
+                cmd = New SqlClient.SqlCommand(sql, conn)
+                ' Every character but digits and dots is removed, so "v1.2.3" is stored as "1.2.3".
+                cmd.Parameters.AddWithValue("@version", System.Text.RegularExpressions.Regex.Replace(versionins, "[^\d.]", ""))
+                cmd.Parameters.AddWithValue("@Serial", serialins)
+                cmd.Parameters.AddWithValue("@Model", modelins)
+                cmd.Parameters.AddWithValue("@comment", commentins)
+                cmd.Parameters.AddWithValue("@date", dat)
+                cmd.Parameters.AddWithValue("@CustomerID", identity)
+                cmd.ExecuteNonQuery()
+            Finally
+                If conn.State = ConnectionState.Open Then
+                    conn.Close()
+                End If
+            End Try
         End If
     End Sub
 

@@ -79,8 +79,8 @@ Public Class ProductLogTests
 
         Dim reports = Rows(folder, "SELECT ReportID, CustomerID, Version, Serial, Model, Comment, Date FROM myTable ORDER BY ReportID;")
         Assert.Equal(2, reports.Count)
-        Assert.Equal({"1", "2", "123", "SN-1", "M-100", "first"}, reports(0).Take(6).Select(Function(v) CStr(v)))
-        Assert.Equal({"2", "1", "20", "SN-2"}, reports(1).Take(4).Select(Function(v) CStr(v)))
+        Assert.Equal({"1", "2", "1.2.3", "SN-1", "M-100", "first"}, reports(0).Take(6).Select(Function(v) CStr(v)))
+        Assert.Equal({"2", "1", "2.0", "SN-2"}, reports(1).Take(4).Select(Function(v) CStr(v)))
         Assert.Equal(DateTime.Today, CDate(reports(1)(6)).Date)
     End Sub
 
