@@ -7,7 +7,7 @@ Public Class EntryFields
         If Not Notes1_added Then
             If CheckBox1.Checked Then
                 Notes1_added = True
-                Notes1_title = TextBox_title1.Text.ToString()
+                Notes1_title = TextBox_title1.Text
                 ' A newly added field starts without a default, so its data box comes back empty
                 ' on the next opening, even though the data is stored below.
                 Notes1_default = False
@@ -34,7 +34,7 @@ Public Class EntryFields
         If Not Notes2_added Then
             If CheckBox2.Checked Then
                 Notes2_added = True
-                Notes2_title = TextBox_title2.Text.ToString
+                Notes2_title = TextBox_title2.Text
                 Notes2_default = False
 
                 If Not fMainForm.DataGridView2.Columns.Contains("IC_NOTES_2") Then
@@ -55,7 +55,7 @@ Public Class EntryFields
         If Not Notes3_added Then
             If CheckBox3.Checked Then
                 Notes3_added = True
-                Notes3_title = TextBox_title3.Text.ToString()
+                Notes3_title = TextBox_title3.Text
                 Notes3_default = False
 
                 If Not fMainForm.DataGridView2.Columns.Contains("IC_NOTES_3") Then
@@ -77,7 +77,7 @@ Public Class EntryFields
         If Not Notes4_added Then
             If CheckBox4.Checked Then
                 Notes4_added = True
-                Notes4_title = TextBox_title4.Text.ToString
+                Notes4_title = TextBox_title4.Text
                 Notes4_default = False
 
                 If Not fMainForm.DataGridView2.Columns.Contains("IC_NOTES_4") Then
@@ -98,7 +98,7 @@ Public Class EntryFields
         If Not Notes5_added Then
             If CheckBox5.Checked Then
                 Notes5_added = True
-                Notes5_title = TextBox_title5.Text.ToString()
+                Notes5_title = TextBox_title5.Text
                 Notes5_default = False
 
                 If Not fMainForm.DataGridView2.Columns.Contains("IC_NOTES_5") Then
@@ -115,13 +115,13 @@ Public Class EntryFields
         End If
 
         '-------------------------------------------------
-        If Notes1_added Then Notes1_data = TextBox_data1.Text.ToString()
+        If Notes1_added Then Notes1_data = TextBox_data1.Text
         ' Data is stored for every added field, default or not. Load only shows it when the
         ' default flag is set.
-        If Notes2_added Then Notes2_data = TextBox_data2.Text.ToString()
-        If Notes3_added Then Notes3_data = TextBox_data3.Text.ToString()
-        If Notes4_added Then Notes4_data = TextBox_data4.Text.ToString()
-        If Notes5_added Then Notes5_data = TextBox_data5.Text.ToString()
+        If Notes2_added Then Notes2_data = TextBox_data2.Text
+        If Notes3_added Then Notes3_data = TextBox_data3.Text
+        If Notes4_added Then Notes4_data = TextBox_data4.Text
+        If Notes5_added Then Notes5_data = TextBox_data5.Text
 
         Me.DialogResult = Windows.Forms.DialogResult.OK
         Me.Close()
