@@ -1,4 +1,4 @@
-Imports System.Data.sql
+Imports System.Data.Sql
 Imports System.IO
 Public Class ProductLog
     Inherits System.Windows.Forms.Form
@@ -77,7 +77,6 @@ Public Class ProductLog
                 ' With no matching customer row this yields 0, and the report is saved with CustomerID
                 ' 0. Run addCustomer first for a new name so the lookup finds its ID.
                 identity = Convert.ToInt32(cmd.ExecuteScalar())
-                Dim dat As DateTime = DateTime.Now
                 sql = "INSERT INTO myTable(ReportID, Version, Serial, Model, Comment, Date, CustomerID) VALUES(" + reportID + ",@version,@Serial,@Model,@comment,@date,@CustomerID );"
                 cmd = New SqlClient.SqlCommand(sql, conn)
                 ' Every character but digits and dots is removed, so "v1.2.3" is stored as "1.2.3".
@@ -85,7 +84,7 @@ Public Class ProductLog
                 cmd.Parameters.AddWithValue("@Serial", serialins)
                 cmd.Parameters.AddWithValue("@Model", modelins)
                 cmd.Parameters.AddWithValue("@comment", commentins)
-                cmd.Parameters.AddWithValue("@date", dat)
+                cmd.Parameters.AddWithValue("@date", DateTime.Now)
                 cmd.Parameters.AddWithValue("@CustomerID", identity)
                 cmd.ExecuteNonQuery()
             Finally
